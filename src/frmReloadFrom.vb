@@ -1,9 +1,6 @@
 Public Class frmReloadFrom
 
-    ''' <summary>
-    ''' Despite its name, this handles the Reload With Query button.
-    ''' </summary>
-    Private Sub btnReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReloadQuery.Click
+    Private Sub btnReloadQuery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReloadQuery.Click
         Dim StrQ As String
         StrQ = "SELECT * FROM tblAdvertInfo Where AdvertID = '1'"
         ' Hidden first so the dialog is gone while the default frmEmployee reloads, and closed
@@ -23,7 +20,7 @@ Public Class frmReloadFrom
         Me.Close()
     End Sub
 
-    Private Sub btnReload_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReload.Click
+    Private Sub btnReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReload.Click
         Me.Hide()
         frmEmployee.RefreshEmployee()
         Me.Close()
